@@ -9,7 +9,7 @@ Public Class AKB48scroll
     Dim i As Integer = 2, j As Integer = 2
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         LinkLabel1.LinkVisited = True
-        System.Diagnostics.Process.Start("http://www.homepage1.example/ ")
+        OpenTarget("http://www.homepage1.example/ ")
     End Sub
 
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
@@ -20,7 +20,15 @@ Public Class AKB48scroll
     End Sub
 
     Private Sub yonde_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yonde.Click
-        System.Diagnostics.Process.Start(Application.StartupPath & "\読んでね.txt")
+        OpenTarget(Application.StartupPath & "\読んでね.txt")
+    End Sub
+    'URL や文書を開く (Mono の Linux では xdg-open に渡す)
+    Private Sub OpenTarget(ByVal target As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", """" & target & """")
+        Else
+            System.Diagnostics.Process.Start(target)
+        End If
     End Sub
     '色を変える
     Private Sub RandomBackColor()
@@ -142,6 +150,6 @@ Public Class AKB48scroll
     Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         LinkLabel2.LinkVisited = True
 
-        System.Diagnostics.Process.Start("http://www.homepage2.example/")
+        OpenTarget("http://www.homepage2.example/")
     End Sub
 End Class
