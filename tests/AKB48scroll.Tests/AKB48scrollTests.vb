@@ -22,7 +22,7 @@ Friend Module Ui
     End Function
 End Module
 
-' The window, its timer and the PATH are shared by every test, so they run one at a time.
+' Forms, the PATH and MONO_PATH belong to the whole process, so these tests run one at a time.
 <Collection("Window")>
 Public Class ProgramTests
     <Fact>
