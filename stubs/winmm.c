@@ -16,6 +16,16 @@
 static struct { char alias[64]; char file[4096]; } opened[16];
 static int count;
 
+/* The slot of an opened alias, or count where none has it. MCI names are not case-sensitive. */
+static int find(const char *alias)
+{
+    int i;
+
+    for (i = 0; i < count && strcasecmp(opened[i].alias, alias) != 0; i++)
+        ;
+    return i;
+}
+
 int mciSendStringA(const char *command, char *returnString, unsigned returnLength, int callback)
 {
     char file[4096], alias[64];
@@ -27,8 +37,7 @@ int mciSendStringA(const char *command, char *returnString, unsigned returnLengt
                 file[i] = '/';
         if (access(file, R_OK) != 0)
             return MCIERR_FILE_NOT_FOUND;
-        for (i = 0; i < count && strcasecmp(opened[i].alias, alias) != 0; i++)
-            ;
+        i = find(alias);
         if (i == sizeof opened / sizeof opened[0])
             i = 0;
         strcpy(opened[i].alias, alias);
@@ -38,12 +47,11 @@ int mciSendStringA(const char *command, char *returnString, unsigned returnLengt
         return 0;
     }
     if (sscanf(command, "play %63s", alias) == 1) {
-        for (i = 0; i < count; i++)
-            if (strcasecmp(opened[i].alias, alias) == 0) {
-                fprintf(stderr, "winmm stand-in: playing %s\n", opened[i].file);
-                return 0;
-            }
-        return MCIERR_INVALID_DEVICE_NAME;
+        i = find(alias);
+        if (i == count)
+            return MCIERR_INVALID_DEVICE_NAME;
+        fprintf(stderr, "winmm stand-in: playing %s\n", opened[i].file);
+        return 0;
     }
     return MCIERR_UNRECOGNIZED_COMMAND;
 }
