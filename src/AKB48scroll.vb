@@ -48,8 +48,8 @@ Public Class AKB48scroll
         p1.Top = p1.Top + j
         ' Only one edge is handled per tick because of the ElseIf chain. At a corner, the other
         ' axis flips on the next tick.
-        If p1.Left >= (Me.Width - p1.Width) Then
-            i = -i
+        If p1.Left >= (Me.ClientSize.Width - p1.Width) Then
+            i = -Math.Abs(i)
             Randomize()
             ' Int(67 * Rnd()) + 1 yields 1 to 67, so every name a1 to a67 must stay on the form. A
             ' missing name makes Controls.Item return Nothing and this line throws.
@@ -57,19 +57,19 @@ Public Class AKB48scroll
             p1.BackgroundImage = Me.Controls.Item("a" & k).BackgroundImage
             RandomBackColor()
         ElseIf p1.Left <= 0 Then
-            i = -i
+            i = Math.Abs(i)
             Randomize()
             k = Int(67 * Rnd()) + 1
             p1.BackgroundImage = Me.Controls.Item("a" & k).BackgroundImage
             RandomBackColor()
-        ElseIf p1.Top >= (Me.Height - p1.Height) Then
-            j = -j
+        ElseIf p1.Top >= (Me.ClientSize.Height - p1.Height) Then
+            j = -Math.Abs(j)
             Randomize()
             k = Int(67 * Rnd()) + 1
             p1.BackgroundImage = Me.Controls.Item("a" & k).BackgroundImage
             RandomBackColor()
         ElseIf p1.Top <= 0 Then
-            j = -j
+            j = Math.Abs(j)
             Randomize()
             k = Int(67 * Rnd()) + 1
             p1.BackgroundImage = Me.Controls.Item("a" & k).BackgroundImage

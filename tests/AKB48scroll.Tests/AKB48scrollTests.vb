@@ -53,8 +53,9 @@ Public Class ProgramTests
         End Using
     End Sub
 
-    ' Puts the photo at (left, top), one tick short of an edge, ticks it into the edge, checks
-    ' that it took a member's photo and a new back colour there, and returns the next tick's step.
+    ' Puts the photo at (left, top), one tick short of an edge or past it, ticks it into the edge,
+    ' checks that it took a member's photo and a new back colour there, and returns the way it
+    ' moves over the next two ticks.
     Private Shared Function BounceOff(ByVal form As Program, ByVal left As Integer, ByVal top As Integer) As Size
         form.p1.Location = New Point(left, top)
         form.p1.BackgroundImage = Nothing
@@ -64,17 +65,23 @@ Public Class ProgramTests
         Assert.NotEqual(Color.Silver.ToArgb(), form.BackColor.ToArgb())
         Dim before = form.p1.Location
         Raise(form.Timer1, "OnTick", EventArgs.Empty)
+        Raise(form.Timer1, "OnTick", EventArgs.Empty)
         Return New Size(form.p1.Left - before.X, form.p1.Top - before.Y)
     End Function
 
     <Fact>
     Public Sub ThePhotoTurnsBackAtEachEdgeAndMovesOnByTheStep()
         Using form As New Program()
-            Dim right = form.Width - form.p1.Width, bottom = form.Height - form.p1.Height
-            Assert.Equal(New Size(-2, 2), BounceOff(form, right - 1, 100))
-            Assert.Equal(New Size(2, 2), BounceOff(form, 1, 100))
-            Assert.Equal(New Size(2, -2), BounceOff(form, 100, bottom - 1))
-            Assert.Equal(New Size(2, 2), BounceOff(form, 100, 1))
+            Dim right = form.ClientSize.Width - form.p1.Width, bottom = form.ClientSize.Height - form.p1.Height
+            Assert.Equal(New Size(-4, 4), BounceOff(form, right - 1, 100))
+            Assert.Equal(New Size(4, 4), BounceOff(form, 1, 100))
+            Assert.Equal(New Size(4, -4), BounceOff(form, 100, bottom - 1))
+            Assert.Equal(New Size(4, 4), BounceOff(form, 100, 1))
+            ' A window made smaller leaves the photo past an edge: it turns in and stays turned.
+            Assert.Equal(New Size(-4, 4), BounceOff(form, right + 10, 100))
+            Assert.Equal(New Size(-4, -4), BounceOff(form, 100, bottom + 10))
+            Assert.Equal(New Size(4, -4), BounceOff(form, -10, 100))
+            Assert.Equal(New Size(4, 4), BounceOff(form, 100, -10))
         End Using
     End Sub
 
