@@ -9,7 +9,7 @@ Public Class AKB48scroll
     Dim i As Integer = 2, j As Integer = 2
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         LinkLabel1.LinkVisited = True
-        OpenTarget("http://www.homepage1.example/ ")
+        OpenTarget("http://www.homepage1.example/")
     End Sub
 
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click

@@ -157,7 +157,7 @@ Public Class OpenerTests
     End Function
 
     <Theory>
-    <InlineData("LinkLabel1", "http://www.homepage1.example/ ")>
+    <InlineData("LinkLabel1", "http://www.homepage1.example/")>
     <InlineData("LinkLabel2", "http://www.homepage2.example/")>
     Public Sub AHomePageLinkTurnsVisitedAndOpensItsSite(ByVal name As String, ByVal url As String)
         Using form As New Program()
