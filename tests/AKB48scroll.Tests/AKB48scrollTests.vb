@@ -22,7 +22,7 @@ Friend Module Ui
     End Function
 End Module
 
-' Forms, the PATH and MONO_PATH belong to the whole process, so these tests run one at a time.
+' Forms and the PATH belong to the whole process, so these tests run one at a time.
 <Collection("Window")>
 Public Class ProgramTests
     <Fact>
@@ -112,8 +112,6 @@ Public Class ProgramTests
     <Fact>
     Public Sub ResetClosesTheWindowAndStartsTheProgramAgain()
         Dim before = ProgramProcesses()
-        ' As the README's start command does, so that the new instance finds the program's libraries.
-        Environment.SetEnvironmentVariable("MONO_PATH", Application.StartupPath)
         Dim form As New Program()
         form.Show()
         Raise(form.Label3, "OnClick", EventArgs.Empty)
@@ -122,7 +120,6 @@ Public Class ProgramTests
             ' The new instance has made its window once it plays its song through winmm.
             Assert.True(WaitFor(Function() ProgramProcesses().Except(before).Any(Function(id) Proc(id, "maps").Contains("libwinmm.so"))))
         Finally
-            Environment.SetEnvironmentVariable("MONO_PATH", Nothing)
             For Each id In ProgramProcesses().Except(before)
                 Process.GetProcessById(CInt(id)).Kill()
             Next
@@ -172,7 +169,7 @@ Public Class OpenerTests
     Public Sub ReadMeOpensTheTextBesideTheProgram()
         Using form As New Program()
             Raise(form.yonde, "OnClick", EventArgs.Empty)
-            Dim target = Opened().Replace("\", "/")
+            Dim target = Opened()
             Assert.Equal(Path.Combine(Application.StartupPath, "読んでね.txt"), target)
             Assert.True(File.Exists(target))
         End Using
