@@ -16,11 +16,11 @@ Public Class AKB48scroll
         ' Close only starts shutdown, so the next line still runs and the new instance is
         ' launched.
         Me.Close()
-        System.Diagnostics.Process.Start(Application.StartupPath & System.IO.Path.DirectorySeparatorChar & "AKB48scroll.exe")
+        System.Diagnostics.Process.Start(System.IO.Path.Combine(Application.StartupPath, "AKB48scroll.exe"))
     End Sub
 
     Private Sub yonde_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yonde.Click
-        OpenTarget(Application.StartupPath & System.IO.Path.DirectorySeparatorChar & "読んでね.txt")
+        OpenTarget(System.IO.Path.Combine(Application.StartupPath, "読んでね.txt"))
     End Sub
     'URL や文書を開く (Mono の Linux では xdg-open に渡す)
     Private Sub OpenTarget(ByVal target As String)
